@@ -4,10 +4,895 @@ Option Explicit On
 Partial Public Class PFCDataSet
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    Private tabletbLoanAmortization As tbLoanAmortizationDataTable
+    Private tabletbLoanAmortizationTable As tbLoanAmortizationTableDataTable
+    Private tabletbAmortizationTable As tbAmortizationTableDataTable
+    Private tabletbAmortization As tbAmortizationDataTable
+    Private tabletbOnePayment As tbOnePaymentDataTable
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property tbLoanAmortization() As tbLoanAmortizationDataTable
+        Get
+            Return Me.tabletbLoanAmortization
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property tbLoanAmortizationTable() As tbLoanAmortizationTableDataTable
+        Get
+            Return Me.tabletbLoanAmortizationTable
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property tbAmortizationTable() As tbAmortizationTableDataTable
+        Get
+            Return Me.tabletbAmortizationTable
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property tbAmortization() As tbAmortizationDataTable
+        Get
+            Return Me.tabletbAmortization
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public ReadOnly Property tbOnePayment() As tbOnePaymentDataTable
+        Get
+            Return Me.tabletbOnePayment
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "PFCDataSet"
+        Me.tabletbLoanAmortization = New tbLoanAmortizationDataTable()
+        MyBase.Tables.Add(Me.tabletbLoanAmortization)
+        Me.tabletbLoanAmortizationTable = New tbLoanAmortizationTableDataTable()
+        MyBase.Tables.Add(Me.tabletbLoanAmortizationTable)
+        Me.tabletbAmortizationTable = New tbAmortizationTableDataTable()
+        MyBase.Tables.Add(Me.tabletbAmortizationTable)
+        Me.tabletbAmortization = New tbAmortizationDataTable()
+        MyBase.Tables.Add(Me.tabletbAmortization)
+        Me.tabletbOnePayment = New tbOnePaymentDataTable()
+        MyBase.Tables.Add(Me.tabletbOnePayment)
+    End Sub
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tbLoanAmortizationDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Private columnL_ID As Global.System.Data.DataColumn
+        Private columnL_Name As Global.System.Data.DataColumn
+        Private columnL_Description As Global.System.Data.DataColumn
+        Private columnL_LoanAmount As Global.System.Data.DataColumn
+        Private columnL_Interest As Global.System.Data.DataColumn
+        Private columnL_Terms As Global.System.Data.DataColumn
+        Private columnL_StartDate As Global.System.Data.DataColumn
+        Private columnL_Period As Global.System.Data.DataColumn
+        Private columnL_ExtraPayment As Global.System.Data.DataColumn
+        Private columnL_XstraChecked As Global.System.Data.DataColumn
+        Private columnL_XstraStartDate As Global.System.Data.DataColumn
+        Private columnL_OnceOff As Global.System.Data.DataColumn
+        Private columnL_OnceOffChecked As Global.System.Data.DataColumn
+        Private columnL_OnceOffDate As Global.System.Data.DataColumn
+        Private columnL_TotalLoanAmount As Global.System.Data.DataColumn
+        Private columnL_TotalTerms As Global.System.Data.DataColumn
+        Private columnL_TotalInterest As Global.System.Data.DataColumn
+        Private columnL_Repayment As Global.System.Data.DataColumn
+        Private columnL_DateTimeStamp As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbLoanAmortization"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_DescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Description
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_LoanAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_LoanAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_InterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Interest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Terms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_StartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_StartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_PeriodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_ExtraPaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ExtraPayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_XstraCheckedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_XstraChecked
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_XstraStartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_XstraStartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_OnceOffColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_OnceOff
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_OnceOffCheckedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_OnceOffChecked
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_OnceOffDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_OnceOffDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TotalLoanAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_TotalLoanAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TotalTermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_TotalTerms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TotalInterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_TotalInterest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_RepaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Repayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_DateTimeStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_DateTimeStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbLoanAmortizationRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbLoanAmortizationRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnL_ID = New Global.System.Data.DataColumn("L_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ID)
+            Me.columnL_Name = New Global.System.Data.DataColumn("L_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Name)
+            Me.columnL_Description = New Global.System.Data.DataColumn("L_Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Description)
+            Me.columnL_LoanAmount = New Global.System.Data.DataColumn("L_LoanAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_LoanAmount)
+            Me.columnL_Interest = New Global.System.Data.DataColumn("L_Interest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Interest)
+            Me.columnL_Terms = New Global.System.Data.DataColumn("L_Terms", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Terms)
+            Me.columnL_StartDate = New Global.System.Data.DataColumn("L_StartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_StartDate)
+            Me.columnL_Period = New Global.System.Data.DataColumn("L_Period", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Period)
+            Me.columnL_ExtraPayment = New Global.System.Data.DataColumn("L_ExtraPayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ExtraPayment)
+            Me.columnL_XstraChecked = New Global.System.Data.DataColumn("L_XstraChecked", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_XstraChecked)
+            Me.columnL_XstraStartDate = New Global.System.Data.DataColumn("L_XstraStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_XstraStartDate)
+            Me.columnL_OnceOff = New Global.System.Data.DataColumn("L_OnceOff", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_OnceOff)
+            Me.columnL_OnceOffChecked = New Global.System.Data.DataColumn("L_OnceOffChecked", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_OnceOffChecked)
+            Me.columnL_OnceOffDate = New Global.System.Data.DataColumn("L_OnceOffDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_OnceOffDate)
+            Me.columnL_TotalLoanAmount = New Global.System.Data.DataColumn("L_TotalLoanAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_TotalLoanAmount)
+            Me.columnL_TotalTerms = New Global.System.Data.DataColumn("L_TotalTerms", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_TotalTerms)
+            Me.columnL_TotalInterest = New Global.System.Data.DataColumn("L_TotalInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_TotalInterest)
+            Me.columnL_Repayment = New Global.System.Data.DataColumn("L_Repayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Repayment)
+            Me.columnL_DateTimeStamp = New Global.System.Data.DataColumn("L_DateTimeStamp", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_DateTimeStamp)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnL_ID}, true))
+            Me.columnL_ID.AutoIncrement = true
+            Me.columnL_ID.AllowDBNull = false
+            Me.columnL_ID.Unique = true
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tbLoanAmortizationTableDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Private columnL_ID As Global.System.Data.DataColumn
+        Private columnLA_Terms As Global.System.Data.DataColumn
+        Private columnLA_Date As Global.System.Data.DataColumn
+        Private columnLA_Principle As Global.System.Data.DataColumn
+        Private columnLA_Interest As Global.System.Data.DataColumn
+        Private columnLA_Repayment As Global.System.Data.DataColumn
+        Private columnLA_Balance As Global.System.Data.DataColumn
+        Private columnLA_TotalInterest As Global.System.Data.DataColumn
+        Private columnLA_ExtraPayment As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbLoanAmortizationTable"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_TermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_Terms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_Date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_PrincipleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_Principle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_InterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_Interest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_RepaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_Repayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_BalanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_Balance
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_TotalInterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_TotalInterest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LA_ExtraPaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_ExtraPayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbLoanAmortizationTableRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbLoanAmortizationTableRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnL_ID = New Global.System.Data.DataColumn("L_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ID)
+            Me.columnLA_Terms = New Global.System.Data.DataColumn("LA_Terms", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_Terms)
+            Me.columnLA_Date = New Global.System.Data.DataColumn("LA_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_Date)
+            Me.columnLA_Principle = New Global.System.Data.DataColumn("LA_Principle", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_Principle)
+            Me.columnLA_Interest = New Global.System.Data.DataColumn("LA_Interest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_Interest)
+            Me.columnLA_Repayment = New Global.System.Data.DataColumn("LA_Repayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_Repayment)
+            Me.columnLA_Balance = New Global.System.Data.DataColumn("LA_Balance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_Balance)
+            Me.columnLA_TotalInterest = New Global.System.Data.DataColumn("LA_TotalInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_TotalInterest)
+            Me.columnLA_ExtraPayment = New Global.System.Data.DataColumn("LA_ExtraPayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLA_ExtraPayment)
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tbAmortizationTableDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Private columnA_ID As Global.System.Data.DataColumn
+        Private columnL_ID As Global.System.Data.DataColumn
+        Private columnA_Terms As Global.System.Data.DataColumn
+        Private columnA_Date As Global.System.Data.DataColumn
+        Private columnA_Principle As Global.System.Data.DataColumn
+        Private columnA_Interest As Global.System.Data.DataColumn
+        Private columnA_Repayment As Global.System.Data.DataColumn
+        Private columnA_Balance As Global.System.Data.DataColumn
+        Private columnA_TotalInterest As Global.System.Data.DataColumn
+        Private columnA_ExtraPayment As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbAmortizationTable"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_TermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_Terms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_Date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_PrincipleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_Principle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_InterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_Interest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_RepaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_Repayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_BalanceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_Balance
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_TotalInterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_TotalInterest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property A_ExtraPaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnA_ExtraPayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbAmortizationTableRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbAmortizationTableRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnA_ID = New Global.System.Data.DataColumn("A_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ID)
+            Me.columnL_ID = New Global.System.Data.DataColumn("L_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ID)
+            Me.columnA_Terms = New Global.System.Data.DataColumn("A_Terms", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Terms)
+            Me.columnA_Date = New Global.System.Data.DataColumn("A_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Date)
+            Me.columnA_Principle = New Global.System.Data.DataColumn("A_Principle", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Principle)
+            Me.columnA_Interest = New Global.System.Data.DataColumn("A_Interest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Interest)
+            Me.columnA_Repayment = New Global.System.Data.DataColumn("A_Repayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Repayment)
+            Me.columnA_Balance = New Global.System.Data.DataColumn("A_Balance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_Balance)
+            Me.columnA_TotalInterest = New Global.System.Data.DataColumn("A_TotalInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_TotalInterest)
+            Me.columnA_ExtraPayment = New Global.System.Data.DataColumn("A_ExtraPayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA_ExtraPayment)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnA_ID}, true))
+            Me.columnA_ID.AutoIncrement = true
+            Me.columnA_ID.AllowDBNull = false
+            Me.columnA_ID.Unique = true
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tbAmortizationDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Private columnL_ID As Global.System.Data.DataColumn
+        Private columnHP_ID As Global.System.Data.DataColumn
+        Private columnL_Name As Global.System.Data.DataColumn
+        Private columnL_Description As Global.System.Data.DataColumn
+        Private columnL_LoanAmount As Global.System.Data.DataColumn
+        Private columnL_Interest As Global.System.Data.DataColumn
+        Private columnL_Terms As Global.System.Data.DataColumn
+        Private columnL_StartDate As Global.System.Data.DataColumn
+        Private columnL_Period As Global.System.Data.DataColumn
+        Private columnL_ExtraPayment As Global.System.Data.DataColumn
+        Private columnL_XstraChecked As Global.System.Data.DataColumn
+        Private columnL_XstraStartDate As Global.System.Data.DataColumn
+        Private columnL_OnceOff As Global.System.Data.DataColumn
+        Private columnL_OnceOffChecked As Global.System.Data.DataColumn
+        Private columnL_OnceOffDate As Global.System.Data.DataColumn
+        Private columnL_TotalLoanAmount As Global.System.Data.DataColumn
+        Private columnL_TotalTerms As Global.System.Data.DataColumn
+        Private columnL_TotalInterest As Global.System.Data.DataColumn
+        Private columnL_Repayment As Global.System.Data.DataColumn
+        Private columnL_DateTimeStamp As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbAmortization"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property HP_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHP_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_NameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_DescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Description
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_LoanAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_LoanAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_InterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Interest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Terms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_StartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_StartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_PeriodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Period
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_ExtraPaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ExtraPayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_XstraCheckedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_XstraChecked
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_XstraStartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_XstraStartDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_OnceOffColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_OnceOff
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_OnceOffCheckedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_OnceOffChecked
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_OnceOffDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_OnceOffDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TotalLoanAmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_TotalLoanAmount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TotalTermsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_TotalTerms
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_TotalInterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_TotalInterest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_RepaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_Repayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_DateTimeStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_DateTimeStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbAmortizationRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbAmortizationRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnL_ID = New Global.System.Data.DataColumn("L_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ID)
+            Me.columnHP_ID = New Global.System.Data.DataColumn("HP_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHP_ID)
+            Me.columnL_Name = New Global.System.Data.DataColumn("L_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Name)
+            Me.columnL_Description = New Global.System.Data.DataColumn("L_Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Description)
+            Me.columnL_LoanAmount = New Global.System.Data.DataColumn("L_LoanAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_LoanAmount)
+            Me.columnL_Interest = New Global.System.Data.DataColumn("L_Interest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Interest)
+            Me.columnL_Terms = New Global.System.Data.DataColumn("L_Terms", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Terms)
+            Me.columnL_StartDate = New Global.System.Data.DataColumn("L_StartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_StartDate)
+            Me.columnL_Period = New Global.System.Data.DataColumn("L_Period", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Period)
+            Me.columnL_ExtraPayment = New Global.System.Data.DataColumn("L_ExtraPayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ExtraPayment)
+            Me.columnL_XstraChecked = New Global.System.Data.DataColumn("L_XstraChecked", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_XstraChecked)
+            Me.columnL_XstraStartDate = New Global.System.Data.DataColumn("L_XstraStartDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_XstraStartDate)
+            Me.columnL_OnceOff = New Global.System.Data.DataColumn("L_OnceOff", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_OnceOff)
+            Me.columnL_OnceOffChecked = New Global.System.Data.DataColumn("L_OnceOffChecked", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_OnceOffChecked)
+            Me.columnL_OnceOffDate = New Global.System.Data.DataColumn("L_OnceOffDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_OnceOffDate)
+            Me.columnL_TotalLoanAmount = New Global.System.Data.DataColumn("L_TotalLoanAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_TotalLoanAmount)
+            Me.columnL_TotalTerms = New Global.System.Data.DataColumn("L_TotalTerms", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_TotalTerms)
+            Me.columnL_TotalInterest = New Global.System.Data.DataColumn("L_TotalInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_TotalInterest)
+            Me.columnL_Repayment = New Global.System.Data.DataColumn("L_Repayment", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_Repayment)
+            Me.columnL_DateTimeStamp = New Global.System.Data.DataColumn("L_DateTimeStamp", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_DateTimeStamp)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnL_ID}, true))
+            Me.columnL_ID.AutoIncrement = true
+            Me.columnL_ID.AllowDBNull = false
+            Me.columnL_ID.Unique = true
+        End Sub
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Partial Public Class tbOnePaymentDataTable
+        Inherits Global.System.Data.DataTable
+        
+        Private columnOP_ID As Global.System.Data.DataColumn
+        Private columnL_ID As Global.System.Data.DataColumn
+        Private columnOP_Amount As Global.System.Data.DataColumn
+        Private columnOP_Date As Global.System.Data.DataColumn
+        Private columnOP_Note As Global.System.Data.DataColumn
+        Private columnOP_DateTimeStamp As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tbOnePayment"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OP_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOP_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property L_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnL_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OP_AmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOP_Amount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OP_DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOP_Date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OP_NoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOP_Note
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OP_DateTimeStampColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOP_DateTimeStamp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tbOnePaymentRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tbOnePaymentRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnOP_ID = New Global.System.Data.DataColumn("OP_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOP_ID)
+            Me.columnL_ID = New Global.System.Data.DataColumn("L_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnL_ID)
+            Me.columnOP_Amount = New Global.System.Data.DataColumn("OP_Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOP_Amount)
+            Me.columnOP_Date = New Global.System.Data.DataColumn("OP_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOP_Date)
+            Me.columnOP_Note = New Global.System.Data.DataColumn("OP_Note", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOP_Note)
+            Me.columnOP_DateTimeStamp = New Global.System.Data.DataColumn("OP_DateTimeStamp", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOP_DateTimeStamp)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnOP_ID}, true))
+            Me.columnOP_ID.AutoIncrement = true
+            Me.columnOP_ID.AllowDBNull = false
+            Me.columnOP_ID.Unique = true
+        End Sub
+    End Class
+    
     Partial Public Class tbLoanAmortizationTableRow
         Inherits Global.System.Data.DataRow
         
         Private tabletbLoanAmortizationTable As tbLoanAmortizationTableDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tabletbLoanAmortizationTable = CType(Me.Table,tbLoanAmortizationTableDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property LA_Principle() As Decimal
@@ -639,3 +1524,59 @@ Partial Public Class PFCDataSet
     End Class
     
 End Class
+
+Namespace PFCDataSetTableAdapters
+    
+    '''<summary>
+    '''The adapters that the forms place on themselves; the tables are filled in memory, so none holds a connection.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class tbLoanAmortizationTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill As Boolean
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class tbLoanAmortizationTableTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property ClearBeforeFill As Boolean
+    End Class
+    
+    Partial Public Class tbAmortizationTableAdapter
+        Inherits Global.System.ComponentModel.Component
+    End Class
+    
+    Partial Public Class tbAmortizationTableTableAdapter
+        Inherits Global.System.ComponentModel.Component
+    End Class
+    
+    Partial Public Class tbOnePaymentTableAdapter
+        Inherits Global.System.ComponentModel.Component
+    End Class
+    
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder As UpdateOrderOption
+        
+        Public Property tbLoanAmortizationTableAdapter As tbLoanAmortizationTableAdapter
+        
+        Public Property tbLoanAmortizationTableTableAdapter As tbLoanAmortizationTableTableAdapter
+        
+        Public Property tbAmortizationTableAdapter As tbAmortizationTableAdapter
+        
+        Public Property tbAmortizationTableTableAdapter As tbAmortizationTableTableAdapter
+        
+        Public Property tbOnePaymentTableAdapter As tbOnePaymentTableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate As Boolean
+        
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace
