@@ -4,6 +4,12 @@ Option Explicit On
 Partial Public Class PFCDataSet
     Inherits Global.System.Data.DataSet
     
+    Private tabletbLoanAmortization As tbLoanAmortizationDataTable
+    Private tabletbLoanAmortizationTable As tbLoanAmortizationTableDataTable
+    Private tabletbAmortizationTable As tbAmortizationTableDataTable
+    Private tabletbAmortization As tbAmortizationDataTable
+    Private tabletbOnePayment As tbOnePaymentDataTable
+    
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public Sub New()
         MyBase.New
@@ -11,11 +17,6 @@ Partial Public Class PFCDataSet
         Me.InitClass
         Me.EndInit
     End Sub
-    Private tabletbLoanAmortization As tbLoanAmortizationDataTable
-    Private tabletbLoanAmortizationTable As tbLoanAmortizationTableDataTable
-    Private tabletbAmortizationTable As tbAmortizationTableDataTable
-    Private tabletbAmortization As tbAmortizationDataTable
-    Private tabletbOnePayment As tbOnePaymentDataTable
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Public ReadOnly Property tbLoanAmortization() As tbLoanAmortizationDataTable
