@@ -27,7 +27,6 @@ Namespace Microsoft.Reporting.WinForms
     Public Class ReportViewer
         Inherits UserControl
 
-        Private mode As DisplayMode
         Private ReadOnly pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True,
             .FlowDirection = FlowDirection.TopDown, .WrapContents = False}
 
@@ -42,8 +41,8 @@ Namespace Microsoft.Reporting.WinForms
             _LocalReport = New LocalReport
         End Sub
 
+        ' The grids have one layout, whatever the mode.
         Public Sub SetDisplayMode(ByVal value As DisplayMode)
-            mode = value
         End Sub
 
         Public Sub RefreshReport()
@@ -76,13 +75,14 @@ Namespace Microsoft.Reporting.WinForms
             Dim fields = dataSet.Descendants().Where(Function(x) x.Name.LocalName = "Field").ToList()
             Dim rows As IList = ListBindingHelper.GetList(value)
             Dim properties As PropertyDescriptorCollection = ListBindingHelper.GetListItemProperties(value)
+            Dim columns = fields.Select(Function(f) properties.Find(f.Elements().First(Function(x) x.Name.LocalName = "DataField").Value, True)).ToList()
             Dim grid As New DataGridView With {.Name = name, .ReadOnly = True, .AllowUserToAddRows = False,
                 .RowHeadersVisible = False, .Width = Math.Max(pages.ClientSize.Width - 25, 200)}
             For Each field In fields
                 grid.Columns.Add(field.Attribute("Name").Value, field.Attribute("Name").Value)
             Next
             For Each item In rows
-                grid.Rows.Add(fields.Select(Function(f) properties.Find(f.Elements().First(Function(x) x.Name.LocalName = "DataField").Value, True)?.GetValue(item)).ToArray())
+                grid.Rows.Add(columns.Select(Function(c) c?.GetValue(item)).ToArray())
             Next
             grid.Height = grid.ColumnHeadersHeight + grid.RowTemplate.Height * (rows.Count + 1)
             Return grid
