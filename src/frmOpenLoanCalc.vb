@@ -41,10 +41,13 @@ Public Class frmOpenLoanCalc
         lstCalcs.Columns.Add("LIST OF CALCS", 185, HorizontalAlignment.Left)
 
         For Each file In FileResults
-            ' GetFiles("*.xml") returns names ending in ".xml", so the last 4 characters are cut
-            ' off, e.g. "Car.xml" shows as "Car". Open and Delete later add ".xml" back to this
-            ' text to rebuild the path.
-            lstCalcs.Items.Add(file.Name.Substring(0, file.Name.Length - 4), 0)
+            ' On Windows GetFiles("*.xml") also returns longer extensions that begin with "xml",
+            ' e.g. "Car.xmlx", so only names ending in ".xml" are listed. Their last 4 characters
+            ' are cut off, e.g. "Car.xml" shows as "Car". Open and Delete later add ".xml" back to
+            ' this text to rebuild the path.
+            If file.Extension.Equals(".xml", StringComparison.OrdinalIgnoreCase) Then
+                lstCalcs.Items.Add(file.Name.Substring(0, file.Name.Length - 4), 0)
+            End If
         Next
 
         If lstCalcs.Items.Count > 0 Then
