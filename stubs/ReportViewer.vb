@@ -8,7 +8,6 @@ Imports System.ComponentModel
 
 Namespace Microsoft.Reporting.WinForms
     Public Enum DisplayMode
-        Normal
         PrintLayout
     End Enum
 
