@@ -55,9 +55,6 @@ Public Class frmAmortizationPrint
                 PFCDataSet.tbLoanAmortizationTable.Rows.Add(row1)
             Next
 
-            Dim views As Integer = (PFCDataSet.tbLoanAmortization.Rows.Count)
-            views = (PFCDataSet.tbLoanAmortizationTable.Rows.Count)
-
             ' Reset discards the designer's setup, including its embedded report and data sources.
             ' It must run before ReportPath is set, so the report is read from the Reports folder
             ' beside the executable.

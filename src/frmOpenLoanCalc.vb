@@ -27,8 +27,6 @@ Public Class frmOpenLoanCalc
         Dim info As DirectoryInfo
         Dim file As FileInfo
 
-        Dim xfile As String = ""
-
         OpenDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
 
         info = New DirectoryInfo(OpenDirectory & "\LoanCalc\Calcs\")
@@ -76,8 +74,6 @@ Public Class frmOpenLoanCalc
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        Dim i As Integer = 0
-
         If lstCalcs.Items.Count > 0 Then
 
             If lstCalcs.SelectedItems.Count = 0 OrElse IsNothing(lstCalcs.SelectedItems(0).Text) Then
